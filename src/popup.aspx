@@ -1,0 +1,1 @@
+<%@ Page Inherits="samm_componentes.popup" %><form runat="server"/>
